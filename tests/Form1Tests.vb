@@ -17,10 +17,10 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub PressEndsXtopCountsAndShowsHoleOne()
-        Dim standIn As Process = Process.Start("sh", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "xtop.sh") & """")
         Dim form As Form1 = ShownForm()
+        Dim standIn As Process = Process.Start("sh", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "xtop.sh") & """")
         Try
-            Threading.Thread.Sleep(500)
+            Threading.Thread.Sleep(1000)
             Assert.NotEmpty(Process.GetProcessesByName("xtop"))
             Dim where As Drawing.Point = form.Location
             form.Button1.PerformClick()
@@ -68,5 +68,15 @@ Public Class Form1Tests
         Assert.InRange(watch.ElapsedMilliseconds, 950, 3000)
         Assert.False(holeShown)
         Assert.True(lastPictureShown)
+    End Sub
+
+    <Fact>
+    Public Sub TheSoundsThatTheFormPlaysAreEmbeddedWaves()
+        For Each sound As Stream In {Global.CREOShooter.My.Resources.shoot, Global.CREOShooter.My.Resources.magout, Global.CREOShooter.My.Resources.shoot02}
+            Assert.NotNull(sound)
+            Dim header(3) As Byte
+            sound.Read(header, 0, 4)
+            Assert.Equal("RIFF", Text.Encoding.ASCII.GetString(header))
+        Next
     End Sub
 End Class
